@@ -70,14 +70,15 @@ Public Class Form_Setting
 #Region " Form User Define Method "
 
     Private Sub Ux_Ok_UxClick(ByVal sender As System.Object) Handles Ux_Ok.UxClick
-        ' Checks run in field order and stop at the first blank one, leaving the dialog open; Trim
-        ' makes whitespace-only input count as blank, and the password is never checked.
+        ' Checks run in field order and stop at the first blank one (or a port that Val reads as 0),
+        ' leaving the dialog open; Trim makes whitespace-only input count as blank, and the password
+        ' is never checked.
         If Trim(Text_01.Text) = "" Then
             ShowMessage(Me, "알림", "서버 주소가 없습니다.", "", True)
             Exit Sub
         End If
 
-        If Trim(Text_02.Text) = "" Then
+        If Trim(Text_02.Text) = "" Or Val(Text_02.Text) = 0 Then
             ShowMessage(Me, "알림", "서버 포트가 없습니다.", "", True)
             Exit Sub
         End If
@@ -90,8 +91,8 @@ Public Class Form_Setting
         With Software
 
             .xIP = Trim(Text_01.Text)
-            ' Val reads leading digits, so "8080x" becomes 8080 and text with no leading digits
-            ' becomes 0.
+            ' Val reads leading digits, so "8080x" becomes 8080; text with no leading digits was
+            ' turned away above.
             .xPort = Val(Text_02.Text)
             .xID = Trim(Text_03.Text)
             .xPass = Trim(Text_04.Text)

@@ -69,8 +69,8 @@ Public Class Form_Tests
     End Sub
 
     <Fact>
-    Public Sub Ok_With_A_Blank_Field_Warns_And_Stays_Open_But_Takes_An_Empty_Password()
-        For Each Blank As String() In {({"  ", "8080", "admin"}), ({"10.1.2.3", " ", "admin"}), ({"10.1.2.3", "8080", ""})}
+    Public Sub Ok_With_A_Blank_Field_Or_A_Port_With_No_Number_Warns_And_Stays_Open_But_Takes_An_Empty_Password()
+        For Each Blank As String() In {({"  ", "8080", "admin"}), ({"10.1.2.3", " ", "admin"}), ({"10.1.2.3", "abc", "admin"}), ({"10.1.2.3", "8080", ""})}
             Dim Messages As New List(Of String)
 
             Dim Result As DialogResult = OpenSetting(Sub(Dialog)

@@ -20,7 +20,7 @@ Public Class Form_Setting
     Private Sub Form_Setting_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         ' KeyPreview is set in the designer, so Escape reaches this handler even while a text box
         ' has focus.
-        If e.KeyCode = Keys.Escape = True Then
+        If e.KeyCode = Keys.Escape Then
             Me.DialogResult = DialogResult.Cancel
             Me.Close()
         End If
